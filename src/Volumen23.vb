@@ -55,7 +55,7 @@ Public Class Volumen23
 
     Private Sub Aufgabe6_Click(sender As Object, e As EventArgs) Handles Aufgabe6.Click
         Aufgabe6.Enabled = False
-        Text6.Text = "Eine Lunge enthält etwa 400 000 000 Lungenbläschen mit einem" & Chr(10) & "Durchmesser von 0,2 mm. Wie groß ist die Oberfläche O aller" & Chr(10) & "Lungenbläschen? Welchen Durchmesser d" & Chr(10) & "hätte eine Kugel mit der gleichen Oberfläche? Welche " & Chr(10) & "Oberfläche O hätte eine Kugel, die das gleiche Volumen wie die " & Chr(10) & "gesamten Lungenbläschen hat? O =                dm²."
+        Text6.Text = "Eine Lunge enthält etwa 400 000 000 Lungenbläschen mit einem" & Chr(10) & "Durchmesser von 0,2 mm. Wie groß ist die Oberfläche O aller" & Chr(10) & "Lungenbläschen? Welchen Durchmesser d" & Chr(10) & "hätte eine Kugel mit der gleichen Oberfläche? Welche " & Chr(10) & "Oberfläche O hätte eine Kugel, die das gleiche Volumen wie die " & Chr(10) & "gesamten Lungenbläschen hat? O =                cm²."
         Eintrag8a.Visible = True
         Eintrag8a.Focus()
         a = 0
