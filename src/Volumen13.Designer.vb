@@ -34,6 +34,7 @@ Partial Class Volumen13
         Me.Aufgabe11 = New System.Windows.Forms.Label()
         Me.Eintrag14 = New System.Windows.Forms.RichTextBox()
         Me.Label4 = New System.Windows.Forms.Label()
+        Me.Rechner = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Eintrag10 = New System.Windows.Forms.RichTextBox()
         Me.Loesung8 = New System.Windows.Forms.Button()
@@ -234,6 +235,18 @@ Partial Class Volumen13
         Me.Label4.Size = New System.Drawing.Size(52, 16)
         Me.Label4.TabIndex = 4214
         Me.Label4.Text = "zurück"
+        '
+        'Rechner
+        '
+        Me.Rechner.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Rechner.AutoSize = True
+        Me.Rechner.BackColor = System.Drawing.Color.White
+        Me.Rechner.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rechner.Location = New System.Drawing.Point(995, 730)
+        Me.Rechner.Name = "Rechner"
+        Me.Rechner.Size = New System.Drawing.Size(64, 16)
+        Me.Rechner.TabIndex = 4368
+        Me.Rechner.Text = "Rechner"
         '
         'Label22
         '
@@ -812,6 +825,7 @@ Partial Class Volumen13
         Me.Controls.Add(Me.Aufgabe11)
         Me.Controls.Add(Me.Eintrag14)
         Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Rechner)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Eintrag10)
         Me.Controls.Add(Me.Loesung8)
@@ -868,6 +882,7 @@ Partial Class Volumen13
     Friend WithEvents Aufgabe11 As System.Windows.Forms.Label
     Friend WithEvents Eintrag14 As System.Windows.Forms.RichTextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Rechner As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Eintrag10 As System.Windows.Forms.RichTextBox
     Friend WithEvents Loesung8 As System.Windows.Forms.Button

@@ -170,7 +170,7 @@ Public Class Volumen13
     ''' Starts the calculator and waits for input idle so MainWindowHandle is available. New
     ''' IntPtr(-1) is HWND_TOPMOST, keeping the calculator above this form.
     ''' </summary>
-    Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rechner.Click
         p = Process.Start("calc.exe")                               'Startet Rechner
         p.WaitForInputIdle()                                        'Startet Rechner
         ' SWP_NOSIZE and SWP_NOMOVE make SetWindowPos ignore the zero position and size, so only

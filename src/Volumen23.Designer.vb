@@ -24,6 +24,7 @@ Partial Class Volumen23
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Volumen23))
         Me.Label4 = New System.Windows.Forms.Label()
+        Me.Rechner = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Eintrag10 = New System.Windows.Forms.RichTextBox()
         Me.Loesung12 = New System.Windows.Forms.Button()
@@ -83,6 +84,18 @@ Partial Class Volumen23
         Me.Label4.Size = New System.Drawing.Size(52, 16)
         Me.Label4.TabIndex = 5005
         Me.Label4.Text = "zurück"
+        '
+        'Rechner
+        '
+        Me.Rechner.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Rechner.AutoSize = True
+        Me.Rechner.BackColor = System.Drawing.Color.White
+        Me.Rechner.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rechner.Location = New System.Drawing.Point(995, 730)
+        Me.Rechner.Name = "Rechner"
+        Me.Rechner.Size = New System.Drawing.Size(64, 16)
+        Me.Rechner.TabIndex = 5010
+        Me.Rechner.Text = "Rechner"
         '
         'Label22
         '
@@ -792,6 +805,7 @@ Partial Class Volumen23
         Me.Controls.Add(Me.Loesung13)
         Me.Controls.Add(Me.Aufgabe13)
         Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Rechner)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Eintrag10)
         Me.Controls.Add(Me.Loesung12)
@@ -820,6 +834,7 @@ Partial Class Volumen23
 
     End Sub
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Rechner As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Eintrag10 As System.Windows.Forms.RichTextBox
     Friend WithEvents Loesung12 As System.Windows.Forms.Button

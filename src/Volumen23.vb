@@ -125,7 +125,7 @@ Public Class Volumen23
         Me.Close()
     End Sub
 
-    Private Sub Rechner_Click(sender As Object, e As EventArgs)
+    Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
         p = System.Diagnostics.Process.Start("calc.exe")
         ' MainWindowHandle is zero until the calculator has created its window, so the wait comes
         ' first.

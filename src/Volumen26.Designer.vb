@@ -30,6 +30,7 @@ Partial Class Volumen26
         Me.Loesung13 = New System.Windows.Forms.Button()
         Me.Aufgabe13 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
+        Me.Rechner = New System.Windows.Forms.Label()
         Me.Loesung12 = New System.Windows.Forms.Button()
         Me.Loesung10 = New System.Windows.Forms.Button()
         Me.Aufgabe10 = New System.Windows.Forms.Label()
@@ -154,6 +155,18 @@ Partial Class Volumen26
         Me.Label4.Size = New System.Drawing.Size(52, 16)
         Me.Label4.TabIndex = 5205
         Me.Label4.Text = "zurück"
+        '
+        'Rechner
+        '
+        Me.Rechner.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Rechner.AutoSize = True
+        Me.Rechner.BackColor = System.Drawing.Color.White
+        Me.Rechner.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Rechner.Location = New System.Drawing.Point(995, 730)
+        Me.Rechner.Name = "Rechner"
+        Me.Rechner.Size = New System.Drawing.Size(64, 16)
+        Me.Rechner.TabIndex = 5260
+        Me.Rechner.Text = "Rechner"
         '
         'Loesung12
         '
@@ -497,6 +510,7 @@ Partial Class Volumen26
         Me.BackColor = System.Drawing.SystemColors.GradientActiveCaption
         Me.ClientSize = New System.Drawing.Size(1276, 773)
         Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Rechner)
         Me.Controls.Add(Me.Eintrag19)
         Me.Controls.Add(Me.Eintrag16)
         Me.Controls.Add(Me.Bild1)
@@ -541,6 +555,7 @@ Partial Class Volumen26
     Friend WithEvents Loesung13 As System.Windows.Forms.Button
     Friend WithEvents Aufgabe13 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Rechner As System.Windows.Forms.Label
     Friend WithEvents Loesung12 As System.Windows.Forms.Button
     Friend WithEvents Loesung10 As System.Windows.Forms.Button
     Friend WithEvents Aufgabe10 As System.Windows.Forms.Label

@@ -99,7 +99,7 @@ Public Class Volumen26
     End Sub
 
 
-    Private Sub Rechner_Click(sender As Object, e As EventArgs)
+    Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
 
         p = System.Diagnostics.Process.Start("calc.exe")
         p.WaitForInputIdle()
