@@ -171,12 +171,17 @@ Public Class Volumen13
     ''' IntPtr(-1) is HWND_TOPMOST, keeping the calculator above this form.
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rechner.Click
+        If p IsNot Nothing Then p.Dispose()                         'Startet Rechner
         p = Process.Start("calc.exe")                               'Startet Rechner
-        p.WaitForInputIdle()                                        'Startet Rechner
-        ' SWP_NOSIZE and SWP_NOMOVE make SetWindowPos ignore the zero position and size, so only
-        ' the z-order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), _
-            0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)                   'Startet Rechner
+        Try
+            p.WaitForInputIdle()                                    'Startet Rechner
+            ' SWP_NOSIZE and SWP_NOMOVE make SetWindowPos ignore the zero position and size, so only
+            ' the z-order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), _
+                0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)               'Startet Rechner
+        Catch ex As InvalidOperationException
+            ' calc.exe has handed the calculator on to another process and exited.
+        End Try
     End Sub
 
     Private Sub Eintrag1_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress

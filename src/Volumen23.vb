@@ -126,13 +126,18 @@ Public Class Volumen23
     End Sub
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
+        If p IsNot Nothing Then p.Dispose()
         p = System.Diagnostics.Process.Start("calc.exe")
         ' MainWindowHandle is zero until the calculator has created its window, so the wait comes
         ' first.
-        p.WaitForInputIdle()
-        ' New IntPtr(-1) is HWND_TOPMOST. The two flags keep position and size, so only the
-        ' z-order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            p.WaitForInputIdle()
+            ' New IntPtr(-1) is HWND_TOPMOST. The two flags keep position and size, so only the
+            ' z-order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe has handed the calculator on to another process and exited.
+        End Try
     End Sub
 
 

@@ -101,10 +101,14 @@ Public Class Volumen26
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
 
+        If p IsNot Nothing Then p.Dispose()
         p = System.Diagnostics.Process.Start("calc.exe")
-        p.WaitForInputIdle()
+        Try
+            p.WaitForInputIdle()
 
-        SetWindowPos(p.MainWindowHandle, (-1), Nothing, Nothing, Nothing, Nothing, SWP_NOMOVE Or SWP_NOSIZE)
+            SetWindowPos(p.MainWindowHandle, (-1), Nothing, Nothing, Nothing, Nothing, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As System.InvalidOperationException
+        End Try
 
 
     End Sub
